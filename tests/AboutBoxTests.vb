@@ -32,8 +32,9 @@ Public Class AboutBoxTests
     <Fact>
     Public Sub LinkHandsTheSiteToProcessStart()
         Using box = ShownBox()
-            Dim onClick = GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            Dim raised = Assert.Throws(Of TargetInvocationException)(Sub() onClick.Invoke(Find(box, "KryptonLinkLabel1"), {EventArgs.Empty}))
+            Dim link = CType(Find(box, "KryptonLinkLabel1"), LinkLabel)
+            Dim onLinkClicked = GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic)
+            Dim raised = Assert.Throws(Of TargetInvocationException)(Sub() onLinkClicked.Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))}))
             Dim failure = Assert.IsType(Of Win32Exception)(raised.InnerException)
             Assert.Contains("Process.Start", failure.StackTrace)
             Assert.Contains("AboutBox1.KryptonLinkLabel1_LinkClicked", failure.StackTrace)

@@ -85,20 +85,14 @@ Public Class KryptonLabel
 End Class
 
 Public Class KryptonLinkLabel
-    Inherits KryptonLabel
-
-    Public Event LinkClicked As EventHandler
+    Inherits LinkLabel
 
     Public Sub New()
-        Font = New Font(Font, FontStyle.Underline)
-        ForeColor = Color.Blue
-        Cursor = Cursors.Hand
+        AutoSize = True
+        Values = New ContentValues(Me)
     End Sub
 
-    Protected Overrides Sub OnClick(e As EventArgs)
-        MyBase.OnClick(e)
-        RaiseEvent LinkClicked(Me, e)
-    End Sub
+    Public ReadOnly Property Values As ContentValues
 End Class
 
 Public Class KryptonPanel
